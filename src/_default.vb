@@ -39,13 +39,11 @@ Public Class _default
             Dim table As DataTable = store.Tables("Notifications")
             If Request.Form("__EVENTTARGET") = "dismissNotification" Then
                 Dim id As String = Request.Form("__EVENTARGUMENT")
-                For Each row As DataRow In table.Select()
-                    If id = "0" OrElse Convert.ToString(row("NotificationID")) = id Then row.Delete()
+                Dim removed As DataRow() = Array.FindAll(table.Select(), Function(row) id = "0" OrElse Convert.ToString(row("NotificationID")) = id)
+                For Each row As DataRow In removed
+                    table.Rows.Remove(row)
                 Next
-                If store.HasChanges() Then
-                    store.AcceptChanges()
-                    store.WriteXml(path, XmlWriteMode.WriteSchema)
-                End If
+                If removed.Length > 0 Then store.WriteXml(path, XmlWriteMode.WriteSchema)
             End If
             NotificationsListView.DataSource = table.DefaultView
             NotificationsListView.DataBind()
