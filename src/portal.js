@@ -5,7 +5,7 @@
 // pop-out until the pointer leaves its menu.
 function navMenuItemClicked(name, menu) {
     document.getElementsByName('shell_frame')[0].src = '/' + name.replace(/ /g, '') + '.aspx';
-    var menus = document.querySelectorAll('.RadMenu');
+    var menus = document.querySelectorAll('.RadMenu:hover');
     for (var i = 0; i < menus.length; i++) {
         menus[i].classList.add('rmClosed');
         menus[i].onmouseleave = function () { this.classList.remove('rmClosed'); };
